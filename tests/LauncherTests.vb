@@ -1,0 +1,122 @@
+Imports STALKERSOUP
+
+' The launcher keeps its state in module globals and the working directory, so the tests run one
+' at a time, each in a fresh game folder with the engine stand-in in bin/ and bin_DX11/.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class LauncherTests
+    Implements IDisposable
+
+    Private ReadOnly game As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+    Private ReadOnly home As String = Environment.CurrentDirectory
+    Private form As ssmain
+
+    Private Sub Start(ByVal dx11 As Boolean, Optional ByVal marker As String = Nothing)
+        For Each folder In {"bin", "bin_DX11", "gamedata/shaders/r2", "tb3d"}
+            IO.Directory.CreateDirectory(IO.Path.Combine(game, folder))
+        Next
+        IO.File.Copy(IO.Path.Combine(home, "XR_3DA.exe"), IO.Path.Combine(game, "bin/XR_3DA.exe"))
+        IO.File.Copy(IO.Path.Combine(home, "XR_3DA.exe"), IO.Path.Combine(game, "bin_DX11/XR_3DA.exe"))
+        If dx11 Then IO.File.WriteAllText(IO.Path.Combine(game, "bin_DX11/D3DCompiler_43.dll"), "")
+        If marker IsNot Nothing Then IO.File.WriteAllText(IO.Path.Combine(game, "tb3d", marker), "D3D Mode Command")
+        Environment.CurrentDirectory = game
+        form = Global.STALKERSOUP.My.MyProject.Forms.ssmain
+        form.Show()
+    End Sub
+
+    ' Clicks LAUNCH and returns the line the engine stand-in logs.
+    Private Function Launch() As String
+        form.FileToolStripMenuItem.PerformClick()
+        Dim log = IO.Path.Combine(game, "XR_3DA.log")
+        For i = 1 To 100
+            If IO.File.Exists(log) AndAlso IO.File.ReadAllText(log).EndsWith(Environment.NewLine) Then Return IO.File.ReadAllText(log).Trim()
+            Threading.Thread.Sleep(100)
+        Next
+        Return Nothing
+    End Function
+
+    ' Runs a click that ends in a message box, closes the box from a timer and returns its text.
+    Private Function MessageOf(ByVal item As ToolStripItem) As String
+        Dim text As String = Nothing
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each box As Form In Application.OpenForms
+                                       If box IsNot form Then
+                                           text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+                                           box.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        item.PerformClick()
+        timer.Dispose()
+        Return text
+    End Function
+
+    Private Function GameFile(ByVal path As String) As String
+        Dim full = IO.Path.Combine(game, path)
+        Return If(IO.File.Exists(full), IO.File.ReadAllText(full), Nothing)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If form IsNot Nothing Then form.Dispose()
+        Environment.CurrentDirectory = home
+        IO.Directory.Delete(game, True)
+    End Sub
+
+    <Theory>
+    <InlineData(True, "DX11 Installed but not being used.")>
+    <InlineData(False, "DX11 not installed.")>
+    Public Sub StartShowsTheDX11State(ByVal dx11 As Boolean, ByVal status As String)
+        Start(dx11)
+        Assert.Equal(status, form.ToolStripStatusLabel1.Text)
+        Assert.Equal(dx11, form.DX11ToolStripMenuItem.Enabled)
+        Assert.True(form.DX9ToolStripMenuItem.Checked)
+        Assert.NotNull(form.BackgroundImage)
+    End Sub
+
+    <Fact>
+    Public Sub LaunchPassesTheLaunchOptions()
+        Start(True)
+        Assert.Equal("bin -smap 3076", Launch())
+        IO.File.Delete(IO.Path.Combine(game, "XR_3DA.log"))
+        For Each item In {form.IntroToolStripMenuItem, form.NoDSOUNDToolStripMenuItem, form.PrefetchToolStripMenuItem, form.SMAPToolStripMenuItem}
+            item.PerformClick()
+        Next
+        Assert.Equal("bin -nointro -noprefetch -nodsound", Launch())
+    End Sub
+
+    <Fact>
+    Public Sub LaunchWithoutTheEngineSaysSo()
+        Start(True)
+        IO.File.Delete(IO.Path.Combine(game, "bin/XR_3DA.exe"))
+        Assert.StartsWith("Engine not found", MessageOf(form.FileToolStripMenuItem))
+    End Sub
+
+    <Fact>
+    Public Sub ModeDX11WritesItsFilesAndLaunchesTheDX11Engine()
+        Start(True, "tb3d_launcher_dx09.txt")
+        form.DX11ToolStripMenuItem.PerformClick()
+        Assert.True(form.DX11ToolStripMenuItem.Checked)
+        Assert.False(form.DX9ToolStripMenuItem.Checked)
+        Assert.NotNull(GameFile("tb3d/tb3d_launcher_dx11.txt"))
+        Assert.Null(GameFile("tb3d/tb3d_launcher_dx09.txt"))
+        Assert.Contains("#define DX11" & Environment.NewLine, GameFile("gamedata/shaders/r2/tb3d_shaders.txt"))
+        Assert.Equal("bin_DX11 -smap 3076", Launch())
+
+        form.DX9ToolStripMenuItem.PerformClick()
+        Assert.NotNull(GameFile("tb3d/tb3d_launcher_dx09.txt"))
+        Assert.Null(GameFile("tb3d/tb3d_launcher_dx11.txt"))
+        Assert.DoesNotContain("#define DX11" & Environment.NewLine, GameFile("gamedata/shaders/r2/tb3d_shaders.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub ModeWithoutDX11WritesDX9AndSaysItFailed()
+        Start(False, "tb3d_launcher_dx11.txt")
+        Assert.Equal("Failed to switch to DX9", MessageOf(form.DX9ToolStripMenuItem))
+        Assert.NotNull(GameFile("tb3d/tb3d_launcher_dx09.txt"))
+        Assert.Null(GameFile("tb3d/tb3d_launcher_dx11.txt"))
+        Assert.DoesNotContain("#define DX11" & Environment.NewLine, GameFile("gamedata/shaders/r2/tb3d_shaders.txt"))
+    End Sub
+End Class
