@@ -180,8 +180,11 @@ Module ss_tools
 
     End Sub
 
+    'function : ss_load_settings (nothing) as nothing
+    ' Restores the mode last written by ss_write_network, told by which launcher marker exists;
+    ' as in ss_switch_mode, there is no DX11 mode without DX11.
     Public Sub ss_load_settings()
-
+        is_usingdx11 = is_dx11installed AndAlso My.Computer.FileSystem.FileExists("tb3d//tb3d_launcher_dx11.txt")
     End Sub
 
     Public Sub ss_save_settings()

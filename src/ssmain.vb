@@ -148,11 +148,12 @@ Public Class ssmain
     End Sub
 
     Private Sub AboutThisAppToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutThisAppToolStripMenuItem.Click
-
+        MessageBox.Show(My.Application.Info.Title & " " & My.Application.Info.Version.ToString(), Me.Text, _
+            MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub QUITToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QUITToolStripMenuItem.Click
-
+        Me.Close()
     End Sub
 
     Private Sub ToolStripStatusLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel1.Click

@@ -65,22 +65,23 @@ Public Class LauncherTests
         IO.Directory.Delete(game, True)
     End Sub
 
+    ' A start restores the mode from the launcher marker left in tb3d/, only where DX11 is installed.
     <Theory>
-    <InlineData(True, "DX11 Installed but not being used.")>
-    <InlineData(False, "DX11 not installed.")>
-    Public Sub StartShowsTheDX11State(ByVal dx11 As Boolean, ByVal status As String)
-        Start(dx11)
+    <InlineData(True, Nothing, "DX11 Installed but not being used.", "bin")>
+    <InlineData(True, "tb3d_launcher_dx11.txt", "DX11 Installed and being used.", "bin_DX11")>
+    <InlineData(False, "tb3d_launcher_dx11.txt", "DX11 not installed.", "bin")>
+    Public Sub StartShowsTheDX11StateAndRestoresTheMode(ByVal dx11 As Boolean, ByVal marker As String, ByVal status As String, ByVal engine As String)
+        Start(dx11, marker)
         Assert.Equal(status, form.ToolStripStatusLabel1.Text)
         Assert.Equal(dx11, form.DX11ToolStripMenuItem.Enabled)
         Assert.True(form.DX9ToolStripMenuItem.Checked)
         Assert.NotNull(form.BackgroundImage)
+        Assert.Equal(engine & " -smap 3076", Launch())
     End Sub
 
     <Fact>
     Public Sub LaunchPassesTheLaunchOptions()
         Start(True)
-        Assert.Equal("bin -smap 3076", Launch())
-        IO.File.Delete(IO.Path.Combine(game, "XR_3DA.log"))
         For Each item In {form.IntroToolStripMenuItem, form.NoDSOUNDToolStripMenuItem, form.PrefetchToolStripMenuItem, form.SMAPToolStripMenuItem}
             item.PerformClick()
         Next
@@ -118,5 +119,18 @@ Public Class LauncherTests
         Assert.NotNull(GameFile("tb3d/tb3d_launcher_dx09.txt"))
         Assert.Null(GameFile("tb3d/tb3d_launcher_dx11.txt"))
         Assert.DoesNotContain("#define DX11" & Environment.NewLine, GameFile("gamedata/shaders/r2/tb3d_shaders.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub QuitClosesTheLauncher()
+        Start(True)
+        form.QUITToolStripMenuItem.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTitleAndVersion()
+        Start(True)
+        Assert.Equal("STALKERSOUP " & GetType(ssmain).Assembly.GetName().Version.ToString(), MessageOf(form.AboutThisAppToolStripMenuItem))
     End Sub
 End Class
