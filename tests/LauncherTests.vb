@@ -59,6 +59,13 @@ Public Class LauncherTests
         Return If(IO.File.Exists(full), IO.File.ReadAllText(full), Nothing)
     End Function
 
+    ' Only the launcher marker of the mode is left, and the shader header defines DX11 only in DX11 mode.
+    Private Sub AssertModeFiles(ByVal dx11 As Boolean)
+        Assert.Equal(dx11, GameFile("tb3d/tb3d_launcher_dx11.txt") IsNot Nothing)
+        Assert.Equal(Not dx11, GameFile("tb3d/tb3d_launcher_dx09.txt") IsNot Nothing)
+        Assert.Equal(dx11, GameFile("gamedata/shaders/r2/tb3d_shaders.txt").Contains("#define DX11" & Environment.NewLine))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If form IsNot Nothing Then form.Dispose()
         Environment.CurrentDirectory = home
@@ -101,24 +108,18 @@ Public Class LauncherTests
         form.DX11ToolStripMenuItem.PerformClick()
         Assert.True(form.DX11ToolStripMenuItem.Checked)
         Assert.False(form.DX9ToolStripMenuItem.Checked)
-        Assert.NotNull(GameFile("tb3d/tb3d_launcher_dx11.txt"))
-        Assert.Null(GameFile("tb3d/tb3d_launcher_dx09.txt"))
-        Assert.Contains("#define DX11" & Environment.NewLine, GameFile("gamedata/shaders/r2/tb3d_shaders.txt"))
+        AssertModeFiles(True)
         Assert.Equal("bin_DX11 -smap 3076", Launch())
 
         form.DX9ToolStripMenuItem.PerformClick()
-        Assert.NotNull(GameFile("tb3d/tb3d_launcher_dx09.txt"))
-        Assert.Null(GameFile("tb3d/tb3d_launcher_dx11.txt"))
-        Assert.DoesNotContain("#define DX11" & Environment.NewLine, GameFile("gamedata/shaders/r2/tb3d_shaders.txt"))
+        AssertModeFiles(False)
     End Sub
 
     <Fact>
     Public Sub ModeWithoutDX11WritesDX9AndSaysItFailed()
         Start(False, "tb3d_launcher_dx11.txt")
         Assert.Equal("Failed to switch to DX9", MessageOf(form.DX9ToolStripMenuItem))
-        Assert.NotNull(GameFile("tb3d/tb3d_launcher_dx09.txt"))
-        Assert.Null(GameFile("tb3d/tb3d_launcher_dx11.txt"))
-        Assert.DoesNotContain("#define DX11" & Environment.NewLine, GameFile("gamedata/shaders/r2/tb3d_shaders.txt"))
+        AssertModeFiles(False)
     End Sub
 
     <Fact>
