@@ -1,5 +1,3 @@
-Imports STALKERSOUP
-
 ' The launcher keeps its state in module globals and the working directory, so the tests run one
 ' at a time, each in a fresh game folder with the engine stand-in in bin/ and bin_DX11/.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
