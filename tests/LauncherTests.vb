@@ -25,9 +25,9 @@ Public Class LauncherTests
     ' Clicks LAUNCH and returns the line the engine stand-in logs.
     Private Function Launch() As String
         form.FileToolStripMenuItem.PerformClick()
-        Dim log = IO.Path.Combine(game, "XR_3DA.log")
         For i = 1 To 100
-            If IO.File.Exists(log) AndAlso IO.File.ReadAllText(log).EndsWith(Environment.NewLine) Then Return IO.File.ReadAllText(log).Trim()
+            Dim log = GameFile("XR_3DA.log")
+            If log IsNot Nothing AndAlso log.EndsWith(Environment.NewLine) Then Return log.Trim()
             Threading.Thread.Sleep(100)
         Next
         Return Nothing
