@@ -54,8 +54,8 @@ Module ss_tools
     Public Sub ss_set_permissions()
         'get local directory and StalkerSoup directory
         Dim dir_local As String = IO.Path.GetFullPath(My.Application.Info.DirectoryPath)
-        ' These relative paths resolve against the current working directory, not the program
-        ' folder, so starting the launcher from elsewhere points them at other files.
+        ' These relative paths resolve against the working directory, which ssmain_Load sets to
+        ' the program folder.
         Dim dir_ssoup As String = IO.Path.GetFullPath("gamedata")
         Dim dir_shader As String = IO.Path.GetFullPath("gamedata//shaders//r2//tb3d_shaders.txt")
         Dim dir_launcher As String = IO.Path.GetFullPath("tb3d")

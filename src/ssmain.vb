@@ -5,6 +5,9 @@ Public Class ssmain
     ''' means is_nointro, is_nodsound and is_noprefetch are False and is_smap is True.
     ''' </summary>
     Private Sub ssmain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The game folder is the launcher's own folder, whatever folder it was started from: the
+        ' relative paths below, and the engine it starts, resolve against the working directory.
+        My.Computer.FileSystem.CurrentDirectory = My.Application.Info.DirectoryPath
         smap_size = "3076"
         is_nointro = False
         is_noprefetch = False

@@ -1,23 +1,30 @@
-' The launcher keeps its state in module globals and the working directory, so the tests run one
-' at a time, each in a fresh game folder with the engine stand-in in bin/ and bin_DX11/.
+' The launcher keeps its state in module globals and takes its own folder as the game folder, so
+' the tests run one at a time, each laying out that folder afresh with the engine stand-in in bin/
+' and bin_DX11/.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class LauncherTests
     Implements IDisposable
 
-    Private ReadOnly game As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-    Private ReadOnly home As String = Environment.CurrentDirectory
+    Private ReadOnly game As String = IO.Path.GetDirectoryName(GetType(ssmain).Assembly.Location)
     Private form As ssmain
 
+    Private Sub Clean()
+        For Each folder In {"bin", "bin_DX11", "gamedata", "tb3d"}
+            If IO.Directory.Exists(IO.Path.Combine(game, folder)) Then IO.Directory.Delete(IO.Path.Combine(game, folder), True)
+        Next
+        IO.File.Delete(IO.Path.Combine(game, "XR_3DA.log"))
+    End Sub
+
     Private Sub Start(ByVal dx11 As Boolean, Optional ByVal marker As String = Nothing)
+        Clean()
         For Each folder In {"bin", "bin_DX11", "gamedata/shaders/r2", "tb3d"}
             IO.Directory.CreateDirectory(IO.Path.Combine(game, folder))
         Next
-        IO.File.Copy(IO.Path.Combine(home, "XR_3DA.exe"), IO.Path.Combine(game, "bin/XR_3DA.exe"))
-        IO.File.Copy(IO.Path.Combine(home, "XR_3DA.exe"), IO.Path.Combine(game, "bin_DX11/XR_3DA.exe"))
+        IO.File.Copy(IO.Path.Combine(game, "XR_3DA.exe"), IO.Path.Combine(game, "bin/XR_3DA.exe"))
+        IO.File.Copy(IO.Path.Combine(game, "XR_3DA.exe"), IO.Path.Combine(game, "bin_DX11/XR_3DA.exe"))
         If dx11 Then IO.File.WriteAllText(IO.Path.Combine(game, "bin_DX11/D3DCompiler_43.dll"), "")
         If marker IsNot Nothing Then IO.File.WriteAllText(IO.Path.Combine(game, "tb3d", marker), "D3D Mode Command")
-        Environment.CurrentDirectory = game
         form = Global.STALKERSOUP.My.MyProject.Forms.ssmain
         form.Show()
     End Sub
@@ -66,8 +73,7 @@ Public Class LauncherTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If form IsNot Nothing Then form.Dispose()
-        Environment.CurrentDirectory = home
-        IO.Directory.Delete(game, True)
+        Clean()
     End Sub
 
     ' A start restores the mode from the launcher marker left in tb3d/, only where DX11 is installed.
