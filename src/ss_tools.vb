@@ -13,39 +13,39 @@ Module ss_tools
     Public launcher_path As String
 
     'launcher command line options
-    Public Function cmd_var1()
+    Public Function cmd_nointro()
         ' Each switch carries its own leading space and is empty when off, so the four results can
         ' be appended one after another.
         If is_nointro = True Then
-            cmd_var1 = " -nointro"
+            cmd_nointro = " -nointro"
         Else
-            cmd_var1 = ""
+            cmd_nointro = ""
         End If
     End Function
 
-    Public Function cmd_var2()
+    Public Function cmd_noprefetch()
         If is_noprefetch = True Then
-            cmd_var2 = " -noprefetch"
+            cmd_noprefetch = " -noprefetch"
         Else
-            cmd_var2 = ""
+            cmd_noprefetch = ""
         End If
     End Function
 
-    Public Function cmd_var3()
+    Public Function cmd_nodsound()
         If is_nodsound = True Then
-            cmd_var3 = " -nodsound"
+            cmd_nodsound = " -nodsound"
         Else
-            cmd_var3 = ""
+            cmd_nodsound = ""
         End If
     End Function
 
-    Public Function cmd_var4()
+    Public Function cmd_smap()
         If is_smap = True Then
             ' smap_size is appended as it is; if it is empty, the engine gets "-smap" with no size
             ' after it.
-            cmd_var4 = " -smap " & smap_size
+            cmd_smap = " -smap " & smap_size
         Else
-            cmd_var4 = ""
+            cmd_smap = ""
         End If
     End Function
 

@@ -56,9 +56,9 @@ Public Class ssmain
         If My.Computer.FileSystem.FileExists(ss_game) Then
 
             Dim launch = New System.Diagnostics.ProcessStartInfo(ss_game)
-            ' No separator is added between the parts, so any spacing must come from the cmd_var
-            ' results.
-            launch.Arguments = cmd_var1() + cmd_var2() + cmd_var3() + cmd_var4()
+            ' No separator is added between the parts, so any spacing must come from the
+            ' results of the cmd_ functions.
+            launch.Arguments = cmd_nointro() + cmd_noprefetch() + cmd_nodsound() + cmd_smap()
             launch.WindowStyle = ProcessWindowStyle.Hidden
             launch.UseShellExecute = False
             System.Diagnostics.Process.Start(launch)
