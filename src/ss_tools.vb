@@ -83,7 +83,7 @@ Module ss_tools
         End Try
     End Sub
 
-    'function : ss_swtich_mode
+    'function : ss_switch_mode
     'Writes the d3dblob for DX11 to the shader file
     Function ss_switch_mode() As Boolean
         'only allow program to load when d3d11 is found on dxports
@@ -91,11 +91,11 @@ Module ss_tools
             'writes to tb3d_shaders file
             'writes to tb3d_launcher file
             If is_usingdx11 = True Then
-                Call ss_write_network(True)
+                Call ss_write_launcher(True)
                 Call ss_write_shaders(True)
                 Return True
             Else
-                Call ss_write_network(False)
+                Call ss_write_launcher(False)
                 Call ss_write_shaders(False)
                 Return True
             End If
@@ -103,7 +103,7 @@ Module ss_tools
             ' Clearing the flag keeps the launcher in DX9 mode when DX11 is absent, and the files
             ' are still written so they agree with it.
             is_usingdx11 = False
-            Call ss_write_network(False)
+            Call ss_write_launcher(False)
             Call ss_write_shaders(False)
             Return False
         End If
@@ -136,10 +136,10 @@ Module ss_tools
         End Try
     End Sub
 
-    'function : ss_write_network
+    'function : ss_write_launcher
     ' Parameter(s) : is_dx11 as boolean ; selects which launcher mode file is written
     ' Description : Removes the launcher mode file of the other mode and writes the one for the chosen mode.
-    Public Sub ss_write_network(ByVal is_dx11 As Boolean)
+    Public Sub ss_write_launcher(ByVal is_dx11 As Boolean)
         If is_dx11 = True Then
             Dim file_dx11 As String = "tb3d//tb3d_launcher_dx11.txt"
             Dim file_dx09 As String = "tb3d//tb3d_launcher_dx09.txt"
@@ -181,7 +181,7 @@ Module ss_tools
     End Sub
 
     'function : ss_load_settings (nothing) as nothing
-    ' Restores the mode last written by ss_write_network, told by which launcher marker exists;
+    ' Restores the mode last written by ss_write_launcher, told by which launcher marker exists;
     ' as in ss_switch_mode, there is no DX11 mode without DX11.
     Public Sub ss_load_settings()
         is_usingdx11 = is_dx11installed AndAlso My.Computer.FileSystem.FileExists("tb3d//tb3d_launcher_dx11.txt")
