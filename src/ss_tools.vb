@@ -112,24 +112,24 @@ Module ss_tools
     'header declarations
     Public Sub ss_write_shaders(ByVal is_dx11 As Boolean)
         Try
-            Dim fwrite_dx11 As IO.StreamWriter
+            Dim fwrite_shaders As IO.StreamWriter
             ' Passing False overwrites the file, so each call replaces the whole header.
-            fwrite_dx11 = My.Computer.FileSystem.OpenTextFileWriter(shader_path, False)
+            fwrite_shaders = My.Computer.FileSystem.OpenTextFileWriter(shader_path, False)
             If is_dx11 = True Then
-                fwrite_dx11.WriteLine("#ifndef DX11_LAUNCHER")
-                fwrite_dx11.WriteLine("#define DX11_LAUNCHER")
-                fwrite_dx11.WriteLine("#ifndef DX11")
-                fwrite_dx11.WriteLine("#define DX11")
-                fwrite_dx11.WriteLine("#endif")
-                fwrite_dx11.WriteLine("#endif")
+                fwrite_shaders.WriteLine("#ifndef DX11_LAUNCHER")
+                fwrite_shaders.WriteLine("#define DX11_LAUNCHER")
+                fwrite_shaders.WriteLine("#ifndef DX11")
+                fwrite_shaders.WriteLine("#define DX11")
+                fwrite_shaders.WriteLine("#endif")
+                fwrite_shaders.WriteLine("#endif")
             Else 'ok, this is a bit very hacky, but needed so the file is written to.
                 ' The DX9 branch still writes the guard so the file is rewritten and any earlier
                 ' DX11 define is removed.
-                fwrite_dx11.WriteLine("#ifndef DX11_LAUNCHER")
-                fwrite_dx11.WriteLine("#define DX11_LAUNCHER")
-                fwrite_dx11.WriteLine("#endif")
+                fwrite_shaders.WriteLine("#ifndef DX11_LAUNCHER")
+                fwrite_shaders.WriteLine("#define DX11_LAUNCHER")
+                fwrite_shaders.WriteLine("#endif")
             End If
-            fwrite_dx11.Close()
+            fwrite_shaders.Close()
         Catch ex As Exception
             ss_error_msg(ex.Message)
             Exit Sub
