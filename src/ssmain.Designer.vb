@@ -24,7 +24,7 @@ Partial Class ssmain
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ssmain))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LaunchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ModeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DX9ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DX11ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -62,20 +62,20 @@ Partial Class ssmain
         'MenuStrip1
         '
         Me.MenuStrip1.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ModeToolStripMenuItem, Me.CommCenterToolStripMenuItem, Me.GameSettingsToolStripMenuItem, Me.HelpToolStripMenuItem, Me.QUITToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LaunchToolStripMenuItem, Me.ModeToolStripMenuItem, Me.CommCenterToolStripMenuItem, Me.GameSettingsToolStripMenuItem, Me.HelpToolStripMenuItem, Me.QUITToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(789, 28)
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'FileToolStripMenuItem
+        'LaunchToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.AutoToolTip = True
-        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
-        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(79, 24)
-        Me.FileToolStripMenuItem.Text = "LAUNCH"
-        Me.FileToolStripMenuItem.ToolTipText = "Launch Game"
+        Me.LaunchToolStripMenuItem.AutoToolTip = True
+        Me.LaunchToolStripMenuItem.Name = "LaunchToolStripMenuItem"
+        Me.LaunchToolStripMenuItem.Size = New System.Drawing.Size(79, 24)
+        Me.LaunchToolStripMenuItem.Text = "LAUNCH"
+        Me.LaunchToolStripMenuItem.ToolTipText = "Launch Game"
         '
         'ModeToolStripMenuItem
         '
@@ -331,7 +331,7 @@ Partial Class ssmain
 
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LaunchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents ModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -41,7 +41,7 @@ Public Class ssmain
             ToolStripStatusLabel1.Text = "DX11 not installed."
         End If
     End Sub
-    Private Sub LaunchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileToolStripMenuItem.Click
+    Private Sub LaunchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LaunchToolStripMenuItem.Click
 
         ' Figure out which exe to launch
         Dim ss_game As String

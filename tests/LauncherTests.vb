@@ -31,7 +31,7 @@ Public Class LauncherTests
 
     ' Clicks LAUNCH and returns the line the engine stand-in logs.
     Private Function Launch() As String
-        form.FileToolStripMenuItem.PerformClick()
+        form.LaunchToolStripMenuItem.PerformClick()
         For i = 1 To 100
             Dim log = GameFile("XR_3DA.log")
             If log IsNot Nothing AndAlso log.EndsWith(Environment.NewLine) Then Return log.Trim()
@@ -103,7 +103,7 @@ Public Class LauncherTests
     Public Sub LaunchWithoutTheEngineSaysSo()
         Start(True)
         IO.File.Delete(IO.Path.Combine(game, "bin/XR_3DA.exe"))
-        Assert.StartsWith("Engine not found", MessageOf(form.FileToolStripMenuItem))
+        Assert.StartsWith("Engine not found", MessageOf(form.LaunchToolStripMenuItem))
     End Sub
 
     <Fact>
