@@ -35,9 +35,9 @@ Partial Class ssmain
         Me.MemberCentralToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LoginToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.JoinToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GameSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GameManagerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DownloadableContentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PlugInsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PlugInsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.XR3DAOptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.IntroToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NoDSOUNDToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -46,8 +46,8 @@ Partial Class ssmain
         Me.ModdersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ShadersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GameSettingsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ModeToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GameSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EngineSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ShaderSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PRIBEVIOMembershipToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutThisAppToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -62,7 +62,7 @@ Partial Class ssmain
         'MenuStrip1
         '
         Me.MenuStrip1.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LaunchToolStripMenuItem, Me.ModeToolStripMenuItem, Me.CommCenterToolStripMenuItem, Me.GameSettingsToolStripMenuItem, Me.HelpToolStripMenuItem, Me.QUITToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LaunchToolStripMenuItem, Me.ModeToolStripMenuItem, Me.CommCenterToolStripMenuItem, Me.GameManagerToolStripMenuItem, Me.HelpToolStripMenuItem, Me.QUITToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(789, 28)
@@ -151,14 +151,14 @@ Partial Class ssmain
         Me.JoinToolStripMenuItem.Size = New System.Drawing.Size(115, 24)
         Me.JoinToolStripMenuItem.Text = "Join"
         '
-        'GameSettingsToolStripMenuItem
+        'GameManagerToolStripMenuItem
         '
-        Me.GameSettingsToolStripMenuItem.AutoToolTip = True
-        Me.GameSettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DownloadableContentToolStripMenuItem, Me.PlugInsToolStripMenuItem1, Me.XR3DAOptionsToolStripMenuItem, Me.ModdersToolStripMenuItem, Me.ShadersToolStripMenuItem})
-        Me.GameSettingsToolStripMenuItem.Name = "GameSettingsToolStripMenuItem"
-        Me.GameSettingsToolStripMenuItem.Size = New System.Drawing.Size(123, 24)
-        Me.GameSettingsToolStripMenuItem.Text = "Game Manager"
-        Me.GameSettingsToolStripMenuItem.ToolTipText = "All Game related settings"
+        Me.GameManagerToolStripMenuItem.AutoToolTip = True
+        Me.GameManagerToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DownloadableContentToolStripMenuItem, Me.PlugInsToolStripMenuItem, Me.XR3DAOptionsToolStripMenuItem, Me.ModdersToolStripMenuItem, Me.ShadersToolStripMenuItem})
+        Me.GameManagerToolStripMenuItem.Name = "GameManagerToolStripMenuItem"
+        Me.GameManagerToolStripMenuItem.Size = New System.Drawing.Size(123, 24)
+        Me.GameManagerToolStripMenuItem.Text = "Game Manager"
+        Me.GameManagerToolStripMenuItem.ToolTipText = "All Game related settings"
         '
         'DownloadableContentToolStripMenuItem
         '
@@ -166,11 +166,11 @@ Partial Class ssmain
         Me.DownloadableContentToolStripMenuItem.Size = New System.Drawing.Size(180, 24)
         Me.DownloadableContentToolStripMenuItem.Text = "DLC"
         '
-        'PlugInsToolStripMenuItem1
+        'PlugInsToolStripMenuItem
         '
-        Me.PlugInsToolStripMenuItem1.Name = "PlugInsToolStripMenuItem1"
-        Me.PlugInsToolStripMenuItem1.Size = New System.Drawing.Size(180, 24)
-        Me.PlugInsToolStripMenuItem1.Text = "PlugIns"
+        Me.PlugInsToolStripMenuItem.Name = "PlugInsToolStripMenuItem"
+        Me.PlugInsToolStripMenuItem.Size = New System.Drawing.Size(180, 24)
+        Me.PlugInsToolStripMenuItem.Text = "PlugIns"
         '
         'XR3DAOptionsToolStripMenuItem
         '
@@ -232,23 +232,23 @@ Partial Class ssmain
         'HelpToolStripMenuItem
         '
         Me.HelpToolStripMenuItem.AutoToolTip = True
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GameSettingsToolStripMenuItem1, Me.ModeToolStripMenuItem1, Me.ShaderSettingsToolStripMenuItem, Me.PRIBEVIOMembershipToolStripMenuItem, Me.AboutThisAppToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GameSettingsToolStripMenuItem, Me.EngineSettingsToolStripMenuItem, Me.ShaderSettingsToolStripMenuItem, Me.PRIBEVIOMembershipToolStripMenuItem, Me.AboutThisAppToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(53, 24)
         Me.HelpToolStripMenuItem.Text = "Help"
         Me.HelpToolStripMenuItem.ToolTipText = "Local and on-line help"
         '
-        'GameSettingsToolStripMenuItem1
+        'GameSettingsToolStripMenuItem
         '
-        Me.GameSettingsToolStripMenuItem1.Name = "GameSettingsToolStripMenuItem1"
-        Me.GameSettingsToolStripMenuItem1.Size = New System.Drawing.Size(188, 24)
-        Me.GameSettingsToolStripMenuItem1.Text = "Game Settings"
+        Me.GameSettingsToolStripMenuItem.Name = "GameSettingsToolStripMenuItem"
+        Me.GameSettingsToolStripMenuItem.Size = New System.Drawing.Size(188, 24)
+        Me.GameSettingsToolStripMenuItem.Text = "Game Settings"
         '
-        'ModeToolStripMenuItem1
+        'EngineSettingsToolStripMenuItem
         '
-        Me.ModeToolStripMenuItem1.Name = "ModeToolStripMenuItem1"
-        Me.ModeToolStripMenuItem1.Size = New System.Drawing.Size(188, 24)
-        Me.ModeToolStripMenuItem1.Text = "Engine Settings"
+        Me.EngineSettingsToolStripMenuItem.Name = "EngineSettingsToolStripMenuItem"
+        Me.EngineSettingsToolStripMenuItem.Size = New System.Drawing.Size(188, 24)
+        Me.EngineSettingsToolStripMenuItem.Text = "Engine Settings"
         '
         'ShaderSettingsToolStripMenuItem
         '
@@ -337,7 +337,7 @@ Partial Class ssmain
     Friend WithEvents ModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DX9ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DX11ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GameSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GameManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CommCenterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PDAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MemberCentralToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -346,7 +346,7 @@ Partial Class ssmain
     Friend WithEvents LoginToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents JoinToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DownloadableContentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PlugInsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlugInsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XR3DAOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IntroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NoDSOUNDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -355,8 +355,8 @@ Partial Class ssmain
     Friend WithEvents ModdersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ShadersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GameSettingsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ModeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GameSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EngineSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ShaderSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PRIBEVIOMembershipToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutThisAppToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

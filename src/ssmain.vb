@@ -104,7 +104,7 @@ Public Class ssmain
 
     End Sub
 
-    Private Sub PluginsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlugInsToolStripMenuItem1.Click
+    Private Sub PluginsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlugInsToolStripMenuItem.Click
 
     End Sub
 
@@ -142,7 +142,7 @@ Public Class ssmain
         End If
     End Sub
 
-    Private Sub GameSettingsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GameSettingsToolStripMenuItem1.Click
+    Private Sub GameSettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GameSettingsToolStripMenuItem.Click
 
     End Sub
 
