@@ -40,7 +40,7 @@ Partial Class ssmain
         Me.PlugInsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.XR3DAOptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.IntroToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NoDSOUNDToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DSOUNDToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrefetchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SMAPToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ModdersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -175,7 +175,7 @@ Partial Class ssmain
         'XR3DAOptionsToolStripMenuItem
         '
         Me.XR3DAOptionsToolStripMenuItem.CheckOnClick = True
-        Me.XR3DAOptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.IntroToolStripMenuItem, Me.NoDSOUNDToolStripMenuItem, Me.PrefetchToolStripMenuItem, Me.SMAPToolStripMenuItem})
+        Me.XR3DAOptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.IntroToolStripMenuItem, Me.DSOUNDToolStripMenuItem, Me.PrefetchToolStripMenuItem, Me.SMAPToolStripMenuItem})
         Me.XR3DAOptionsToolStripMenuItem.Name = "XR3DAOptionsToolStripMenuItem"
         Me.XR3DAOptionsToolStripMenuItem.Size = New System.Drawing.Size(180, 24)
         Me.XR3DAOptionsToolStripMenuItem.Text = "Launch Options"
@@ -189,14 +189,14 @@ Partial Class ssmain
         Me.IntroToolStripMenuItem.Size = New System.Drawing.Size(140, 26)
         Me.IntroToolStripMenuItem.Text = "Intro"
         '
-        'NoDSOUNDToolStripMenuItem
+        'DSOUNDToolStripMenuItem
         '
-        Me.NoDSOUNDToolStripMenuItem.Checked = True
-        Me.NoDSOUNDToolStripMenuItem.CheckOnClick = True
-        Me.NoDSOUNDToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.NoDSOUNDToolStripMenuItem.Name = "NoDSOUNDToolStripMenuItem"
-        Me.NoDSOUNDToolStripMenuItem.Size = New System.Drawing.Size(140, 26)
-        Me.NoDSOUNDToolStripMenuItem.Text = "DSOUND"
+        Me.DSOUNDToolStripMenuItem.Checked = True
+        Me.DSOUNDToolStripMenuItem.CheckOnClick = True
+        Me.DSOUNDToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.DSOUNDToolStripMenuItem.Name = "DSOUNDToolStripMenuItem"
+        Me.DSOUNDToolStripMenuItem.Size = New System.Drawing.Size(140, 26)
+        Me.DSOUNDToolStripMenuItem.Text = "DSOUND"
         '
         'PrefetchToolStripMenuItem
         '
@@ -349,7 +349,7 @@ Partial Class ssmain
     Friend WithEvents PlugInsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XR3DAOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IntroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NoDSOUNDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DSOUNDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrefetchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SMAPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ModdersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

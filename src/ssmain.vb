@@ -118,8 +118,8 @@ Public Class ssmain
         End If
     End Sub
 
-    Private Sub LOnodToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoDSOUNDToolStripMenuItem.Click
-        If NoDSOUNDToolStripMenuItem.Checked Then
+    Private Sub LOnodToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DSOUNDToolStripMenuItem.Click
+        If DSOUNDToolStripMenuItem.Checked Then
             is_nodsound = False
         Else
             is_nodsound = True

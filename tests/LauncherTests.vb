@@ -93,7 +93,7 @@ Public Class LauncherTests
     <Fact>
     Public Sub LaunchPassesTheLaunchOptions()
         Start(True)
-        For Each item In {form.IntroToolStripMenuItem, form.NoDSOUNDToolStripMenuItem, form.PrefetchToolStripMenuItem, form.SMAPToolStripMenuItem}
+        For Each item In {form.IntroToolStripMenuItem, form.DSOUNDToolStripMenuItem, form.PrefetchToolStripMenuItem, form.SMAPToolStripMenuItem}
             item.PerformClick()
         Next
         Assert.Equal("bin -nointro -noprefetch -nodsound", Launch())
