@@ -92,7 +92,7 @@ Public Class ssmain
         End If
     End Sub
 
-    Private Sub AvailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AvailableToolStripMenuItem.Click
+    Private Sub AvailableToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AvailableToolStripMenuItem.Click
 
     End Sub
 
@@ -100,15 +100,15 @@ Public Class ssmain
 
     End Sub
 
-    Private Sub DLCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DownloadableContentToolStripMenuItem.Click
+    Private Sub DownloadableContentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DownloadableContentToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub PluginsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlugInsToolStripMenuItem.Click
+    Private Sub PlugInsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlugInsToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub LOintroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IntroToolStripMenuItem.Click
+    Private Sub IntroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IntroToolStripMenuItem.Click
         ' The intro, sound and prefetch flags are the inverse of their check marks, while SMAP
         ' follows its check directly.
         If IntroToolStripMenuItem.Checked Then
@@ -118,7 +118,7 @@ Public Class ssmain
         End If
     End Sub
 
-    Private Sub LOnodToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DSOUNDToolStripMenuItem.Click
+    Private Sub DSOUNDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DSOUNDToolStripMenuItem.Click
         If DSOUNDToolStripMenuItem.Checked Then
             is_nodsound = False
         Else
